@@ -58,7 +58,7 @@ Partial Class frmCondition
         '
         Me.lstOperator.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.lstOperator.FormattingEnabled = True
-        Me.lstOperator.Items.AddRange(New Object() {"lt", "gt", "le", "ge", "eq", "ne", "null", "not-null", "in", "not-in", "between", "not-between", "like", "not-like", "yesterday", "today", "tomorrow ", "next-seven-days", "last-seven-days", "next-week", "last-week", "this-month ", "last-month", "next-month", "on", "on-or-before", "on-or-after", "this-year ", "last-year", "next-year", "eq-userid", "ne-userid", "eq-businessid ", "ne-businessid", "last-x-hours", "next-x-hours", "last-x-days", "next-x-days", "last-x-weeks", "next-x-weeks", "last-x-months", "next-x-months ", "last-x-years", "next-x-years"})
+        Me.lstOperator.Items.AddRange(New Object() {"lt", "gt", "le", "ge", "eq", "ne", "null", "not-null", "in", "not-in", "between", "not-between", "like", "not-like", "yesterday", "today", "tomorrow", "next-seven-days", "last-seven-days", "next-week", "last-week", "this-month", "last-month", "next-month", "on", "on-or-before", "on-or-after", "this-year", "last-year", "next-year", "eq-userid", "ne-userid", "eq-businessid", "ne-businessid", "last-x-hours", "next-x-hours", "last-x-days", "next-x-days", "last-x-weeks", "next-x-weeks", "last-x-months", "next-x-months", "last-x-years", "next-x-years"})
         Me.lstOperator.Location = New System.Drawing.Point(70, 39)
         Me.lstOperator.Name = "lstOperator"
         Me.lstOperator.Size = New System.Drawing.Size(217, 21)

@@ -420,30 +420,6 @@ Namespace Obnolin.FetchXMLBuilder.CrmServiceSdk
     End Class
 
     ''' <summary>
-    ''' Delete target for a territory. It carries only the id of the record to delete.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetDeleteTerritory
-        Inherits CrmServiceSdk.TargetDelete
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
     ''' Delete target for a template. It carries only the id of the record to delete.
     ''' </summary>
     <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
@@ -544,54 +520,6 @@ Namespace Obnolin.FetchXMLBuilder.CrmServiceSdk
     End Class
 
     ''' <summary>
-    ''' Queue target for a phone call. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQueuedPhoneCall
-        Inherits TargetQueued
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
-    ''' Queue target for a letter. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQueuedLetter
-        Inherits TargetQueued
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
     ''' Queue target for an incident. It carries only the id.
     ''' </summary>
     <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
@@ -600,54 +528,6 @@ Namespace Obnolin.FetchXMLBuilder.CrmServiceSdk
      DebuggerStepThrough(), _
      ComponentModel.DesignerCategoryAttribute("code")> _
     Public Class TargetQueuedIncident
-        Inherits TargetQueued
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
-    ''' Queue target for a fax. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQueuedFax
-        Inherits TargetQueued
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
-    ''' Queue target for an email. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQueuedEmail
         Inherits TargetQueued
 
         Private entityIdField As System.Guid
@@ -717,30 +597,6 @@ Namespace Obnolin.FetchXMLBuilder.CrmServiceSdk
      DebuggerStepThrough(), _
      ComponentModel.DesignerCategoryAttribute("code")> _
     Public Class TargetQueuedCampaignResponse
-        Inherits TargetQueued
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
-    ''' Queue target for a campaign activity. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQueuedCampaignActivity
         Inherits TargetQueued
 
         Private entityIdField As System.Guid
@@ -858,30 +714,6 @@ Namespace Obnolin.FetchXMLBuilder.CrmServiceSdk
      DebuggerStepThrough(), _
      ComponentModel.DesignerCategoryAttribute("code")> _
     Public Class TargetQuantifyOpportunity
-        Inherits TargetQuantify
-
-        Private entityIdField As System.Guid
-
-        '''<remarks/>
-        Public Property EntityId() As System.Guid
-            Get
-                Return Me.entityIdField
-            End Get
-            Set(ByVal value As System.Guid)
-                Me.entityIdField = value
-            End Set
-        End Property
-    End Class
-
-    ''' <summary>
-    ''' Quantify target for an invoice. It carries only the id.
-    ''' </summary>
-    <CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"), _
-     System.SerializableAttribute(), _
-     Xml.Serialization.XmlTypeAttribute(Namespace:="http://schemas.microsoft.com/crm/2006/WebServices"), _
-     DebuggerStepThrough(), _
-     ComponentModel.DesignerCategoryAttribute("code")> _
-    Public Class TargetQuantifyInvoice
         Inherits TargetQuantify
 
         Private entityIdField As System.Guid

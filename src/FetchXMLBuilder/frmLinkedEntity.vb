@@ -1,13 +1,13 @@
-Imports Obnolin.FetchXML
+Imports FetchXML
 
-Namespace Obnolin.FetchXMLBuilder
+Namespace FetchXMLBuilder
 Public Class frmLinkedEntity
-    Public LinkedEntity As Obnolin.FetchXML.LinkedEntity
+    Public LinkedEntity As FetchXML.LinkedEntity
     ''' <summary>
     ''' The entity being linked from. Its attributes fill lstTo, shown as the source side.
     ''' </summary>
     Dim Entity As MetadataServiceSdk.EntityMetadata
-    Public Sub New(ByVal LinkedEntity As Obnolin.FetchXML.LinkedEntity, ByVal Entity As MetadataServiceSdk.EntityMetadata)
+    Public Sub New(ByVal LinkedEntity As FetchXML.LinkedEntity, ByVal Entity As MetadataServiceSdk.EntityMetadata)
         MyBase.New()
         InitializeComponent()
 
@@ -22,8 +22,8 @@ Public Class frmLinkedEntity
     ''' filter dialogs edit the objects they are given, so sharing them would let a cancelled edit
     ''' reach the source.
     ''' </summary>
-    Private Function CloneLinkedEntity(ByVal Source As Obnolin.FetchXML.LinkedEntity) As Obnolin.FetchXML.LinkedEntity
-        Dim LinkedEntity As New Obnolin.FetchXML.LinkedEntity(Source.Name)
+    Private Function CloneLinkedEntity(ByVal Source As FetchXML.LinkedEntity) As FetchXML.LinkedEntity
+        Dim LinkedEntity As New FetchXML.LinkedEntity(Source.Name)
         LinkedEntity.LinkType = Source.LinkType
         LinkedEntity.LinkTo = Source.LinkTo
         LinkedEntity.LinkFrom = Source.LinkFrom
@@ -147,7 +147,7 @@ Public Class frmLinkedEntity
         ' Choosing a different entity starts an empty link. Its alias, orders, filters and chosen
         ' attributes are dropped, and every list is rebuilt for that entity.
         If LinkedEntity Is Nothing OrElse lstEntity.SelectedItem.ToString <> LinkedEntity.Name Then
-            LinkedEntity = New Obnolin.FetchXML.LinkedEntity(lstEntity.SelectedItem.ToString)
+            LinkedEntity = New FetchXML.LinkedEntity(lstEntity.SelectedItem.ToString)
             LoadTo()
             LoadFrom(lstEntity.SelectedItem.ToString)
             LoadAttributes(lstEntity.SelectedItem.ToString)
@@ -198,7 +198,7 @@ Public Class frmLinkedEntity
             MessageBox.Show("Select an entity.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
         End If
-        Dim Filter As New Obnolin.FetchXML.Filter
+        Dim Filter As New FetchXML.Filter
         Dim frmFilter As New frmFilter(Filter, Helpers.GetEntity(LinkedEntity.Name))
         If frmFilter.ShowDialog() = Windows.Forms.DialogResult.OK Then
             LinkedEntity.Filters.Add(Filter)
@@ -214,7 +214,7 @@ Public Class frmLinkedEntity
         End If
         ' The selected item is the filter object held in LinkedEntity.Filters, so edits apply to
         ' it directly.
-        Dim Filter As Obnolin.FetchXML.Filter = lstFilters.SelectedItem
+        Dim Filter As FetchXML.Filter = lstFilters.SelectedItem
         Dim frmFilter As New frmFilter(Filter, Helpers.GetEntity(LinkedEntity.Name))
         If frmFilter.ShowDialog() = Windows.Forms.DialogResult.OK Then LoadFilters()
     End Sub

@@ -1,4 +1,4 @@
-Namespace Obnolin.FetchXMLBuilder
+Namespace FetchXMLBuilder
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmLinkedEntity
     Inherits System.Windows.Forms.Form
