@@ -2,14 +2,33 @@ Imports FetchXMLBuilder
 
 <Assembly: Apartment(Threading.ApartmentState.STA)>
 
-<TestFixture>
-Public Class StartTests
+''' <summary>
+''' Closes what a test left open, so that each starts from no window.
+''' </summary>
+Public MustInherit Class FormTests
     <TearDown>
     Public Sub CloseForms()
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray
             F.Dispose()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The Query or Results tab's text with its line ends as LF.
+    ''' </summary>
+    Protected Shared Function Text(ByVal Box As RichTextBox) As String
+        Return Box.Text.Replace(vbCr, "")
+    End Function
+
+    Protected Shared Function Items(ByVal List As ListControl) As String()
+        Dim Objects As IEnumerable = If(TypeOf List Is ListBox, DirectCast(List, ListBox).Items, DirectCast(List, ComboBox).Items)
+        Return Objects.Cast(Of Object).Select(Function(I) I.ToString).ToArray
+    End Function
+End Class
+
+<TestFixture>
+Public Class StartTests
+    Inherits FormTests
 
     <Test>
     Public Sub StartOpensMainWindowWithFetchMetadataAndCancelEndsTheProgram()

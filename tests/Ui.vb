@@ -47,6 +47,18 @@ Friend Module Ui
                                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Types Path into the next open or save file dialog and presses its Open or Save button.
+    ''' </summary>
+    Friend Sub ChooseFile(ByVal Path As String)
+        Expect("DialogForm", Sub(F)
+                                 Dim Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                                 Dim Dialog As Object = F.GetType.GetField("owner", Flags).GetValue(F)
+                                 DirectCast(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Path
+                                 DirectCast(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                             End Sub)
+    End Sub
+
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If Pending.Count = 0 Then Return
         ' A dialog that closed may show again (the Fetch Metadata dialog after a failure).

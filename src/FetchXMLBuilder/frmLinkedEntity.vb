@@ -220,7 +220,7 @@ Public Class frmLinkedEntity
     End Sub
 
     Private Sub btnDeleteFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteFilter.Click
-        If lstFilters.SelectedItem = Nothing Then
+        If lstFilters.SelectedItem Is Nothing Then
             MessageBox.Show("Select a filter.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
         End If

@@ -457,13 +457,13 @@ Public Class frmMain
     Private Sub chkAllAttributes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAllAttributes.CheckedChanged
         txtResult.Text = ""
         txtQuery.Text = ""
-        If chkNoAttrib.Checked Then chkNoAttrib.Checked = False
+        If chkAllAttributes.Checked And chkNoAttrib.Checked Then chkNoAttrib.Checked = False
     End Sub
 
     Private Sub chNoAttributes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNoAttrib.CheckedChanged
         txtResult.Text = ""
         txtQuery.Text = ""
-        If chkAllAttributes.Checked Then chkAllAttributes.Checked = False
+        If chkNoAttrib.Checked And chkAllAttributes.Checked Then chkAllAttributes.Checked = False
     End Sub
 
     Private Sub lstAttributes_ItemCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
