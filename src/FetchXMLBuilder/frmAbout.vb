@@ -6,7 +6,7 @@ Public Class frmAbout
 
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblProduct.Text = Application.ProductName
-        lblVersion.Text = "Version " & Application.ProductVersion
+        lblVersion.Text = "Version " & My.Application.Info.Version.ToString
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
