@@ -45,8 +45,8 @@ Public Class LinkedEntity
         If AllAttributes Then
             Xml &= "<all-attributes/>"
         Else
-            For Each Name As String In Attributes
-                Xml &= "<attribute" & XmlText.Attr("name", Name) & "/>"
+            For Each AttributeName As String In Attributes
+                Xml &= "<attribute" & XmlText.Attr("name", AttributeName) & "/>"
             Next
         End If
         For Each Ordr As Order In Orders
