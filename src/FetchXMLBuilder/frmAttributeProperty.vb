@@ -26,9 +26,9 @@ Public Class frmAttributeProperty
         ' On a modal dialog this closes the form once the handler returns.
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Att.AttributeAlias = txtAlias.Text
-        ' No selection is stored as an empty string, meaning no aggregate.
+        ' No selection is stored as an empty string, meaning no aggregate, unless the aggregate is not in the list; that one is kept.
         If lstAggregate.SelectedIndex = -1 Then
-            Att.Aggregate = ""
+            If lstAggregate.FindStringExact(Att.Aggregate) <> -1 Then Att.Aggregate = ""
         Else
             Att.Aggregate = lstAggregate.SelectedItem.ToString
         End If
