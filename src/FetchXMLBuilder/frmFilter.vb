@@ -62,6 +62,7 @@ Public Class frmFilter
 
         Dim frmCondition As New frmCondition(Condition, Entity)
         Dim DialogResult As DialogResult = frmCondition.ShowDialog()
+        frmCondition.Dispose()
 
         ' A new condition joins the Filter only on OK; otherwise it is dropped.
         If DialogResult = Windows.Forms.DialogResult.OK Then
@@ -83,6 +84,7 @@ Public Class frmFilter
 
         Dim frmCondition As New frmCondition(SelectedCondition, Entity)
         Dim DialogResult As DialogResult = frmCondition.ShowDialog()
+        frmCondition.Dispose()
 
         If DialogResult = Windows.Forms.DialogResult.OK Then
             Call LoadConditions()
@@ -124,6 +126,7 @@ Public Class frmFilter
         ' conditions use the same entity's fields.
         Dim frmFilter As New frmFilter(objFilter, Helpers.GetEntity(Entity.Name))
         Dim DialogResult As DialogResult = frmFilter.ShowDialog()
+        frmFilter.Dispose()
 
         If DialogResult = Windows.Forms.DialogResult.OK Then
             Filter.Filters.Add(objFilter)
@@ -143,6 +146,7 @@ Public Class frmFilter
 
         Dim frmFilter As New frmFilter(SelectedFilter, Helpers.GetEntity(Entity.Name))
         Dim DialogResult As DialogResult = frmFilter.ShowDialog()
+        frmFilter.Dispose()
 
         If DialogResult = Windows.Forms.DialogResult.OK Then
             Call LoadFilters()
