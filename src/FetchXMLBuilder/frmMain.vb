@@ -185,6 +185,8 @@ Public Class frmMain
             For Each ordr As FetchXML.Order In Fetch.Entity.Orders
                 lstOrder.Items.Add(ordr)
             Next
+            txtResult.Text = ""
+            txtQuery.Text = ""
         End If
     End Sub
 
@@ -275,7 +277,7 @@ Public Class frmMain
                         iRet += "/>" + vbCrLf
                     Else
                         If bNodeIsParentWithSingleChildTextNode Then
-                            iRet += ">" + .InnerText
+                            iRet += ">" + .InnerXml
                         Else
                             iRet += ">" + vbCrLf
                         End If
@@ -296,9 +298,9 @@ Public Class frmMain
 
                 Case XmlNodeType.Attribute
                     If InStr(1, .InnerText, Chr(34)) > 0 Then
-                        iRet = " " + .Name + "='" + .InnerText + "'"
+                        iRet = " " + .Name + "='" + System.Security.SecurityElement.Escape(.InnerText) + "'"
                     Else
-                        iRet = " " + .Name + "='" + .InnerText + "'"
+                        iRet = " " + .Name + "='" + System.Security.SecurityElement.Escape(.InnerText) + "'"
                     End If
 
                 ' Entity declaration nodes are dropped from the output.
@@ -592,6 +594,7 @@ Public Class frmMain
 
                 Catch ex As Exception
                     MessageBox.Show("Error importing file. Check that file is in proper FetchXML syntax.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    fileContents.Close()
                 End Try
             End If
         End If
