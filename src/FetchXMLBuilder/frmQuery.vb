@@ -23,12 +23,12 @@ Public Class frmQuery
             Me.Cursor = Cursors.WaitCursor
             Dim fetch As String
             If Type = QueryType.User Then
-                Me.Name = "User Query"
+                Me.Text = "User Query"
                 ' Requests name then fetchxml; the list text and the returned XML read the first
                 ' and second child of each result by position.
                 fetch = "<fetch mapping='logical'><entity name='userquery'><attribute name='name'/><attribute name='fetchxml'/></entity></fetch>"
             Else
-                Me.Name = "Saved Query"
+                Me.Text = "Saved Query"
                 fetch = "<fetch mapping='logical'><entity name='savedquery'><attribute name='name'/><attribute name='fetchxml'/></entity></fetch>"
             End If
             Dim crmService As New CRMServiceSDK.CrmService
