@@ -29,7 +29,11 @@ Public Class frmFetchMetadata
     Public Sub SetCRMServer(ByVal CRMServer As String)
         Try
             ' Failures are ignored so the fetch goes on regardless.
-            ConfigurationManager.AppSettings.Set("CRMServer", CRMServer)
+            Dim Config As System.Configuration.Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
+            Config.AppSettings.Settings.Remove("CRMServer")
+            Config.AppSettings.Settings.Add("CRMServer", CRMServer)
+            Config.Save(ConfigurationSaveMode.Modified)
+            ConfigurationManager.RefreshSection("appSettings")
         Catch e As Exception
         End Try
     End Sub
