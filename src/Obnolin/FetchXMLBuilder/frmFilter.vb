@@ -59,6 +59,7 @@ Public Class frmFilter
             Filter.Conditions.Add(xCondition)
             LoadConditions()
         End If
+        frmCondition.Dispose()
     End Sub
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If lstConditions.SelectedIndex = -1 Then
@@ -71,6 +72,7 @@ Public Class frmFilter
             If frmCondition.ShowDialog = DialogResult.OK Then
                 LoadConditions()
             End If
+            frmCondition.Dispose()
         End If
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
