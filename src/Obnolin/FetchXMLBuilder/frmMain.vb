@@ -172,6 +172,8 @@ Public Class frmMain
             For Each order As FetchXML.Order In Fetch.Entity.Orders
                 lstOrder.Items.Add(order)
             Next
+            txtResult.Text = ""
+            txtQuery.Text = ""
         End If
     End Sub
 
@@ -273,7 +275,7 @@ Public Class frmMain
                         'don't add a carriage return if we're dealing with an element
                         'that contains ONLY a text node
                         If (bEmptyNode) Then
-                            strXML = strXML & ">" & .InnerText
+                            strXML = strXML & ">" & .InnerXml
                         Else
                             strXML = strXML & ">" & vbCrLf
                         End If
@@ -306,9 +308,9 @@ Public Class frmMain
                     'add the name value pair, and try to preserve any single or 
                     'double quotes embedded within the attribute value
                     If (InStr(1, .InnerText, """") > 0) Then
-                        strXML = strXML & " " & .Name & "='" & .InnerText & "'"
+                        strXML = strXML & " " & .Name & "='" & Replace(Replace(.InnerText, "&", "&amp;"), "<", "&lt;") & "'"
                     Else
-                        strXML = strXML & " " & .Name & "=" & """" & .InnerText & """"
+                        strXML = strXML & " " & .Name & "=" & """" & Replace(Replace(.InnerText, "&", "&amp;"), "<", "&lt;") & """"
                     End If
 
                 ' Entity nodes produce no output.
@@ -345,7 +347,7 @@ Public Class frmMain
             Cursor = Cursors.WaitCursor
             Fetch.Entity.AllAttributes = chkAllAttributes.Checked
             If Not chkAllAttributes.Checked Then
-                If lstAttributes.SelectedItems.Count = 0 Then
+                If lstAttributes.CheckedItems.Count = 0 Then
                     MessageBox.Show("Select at least one attribute or check all attributes.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Cursor = Cursors.Default
                     Exit Sub
