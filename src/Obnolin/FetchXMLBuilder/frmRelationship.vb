@@ -17,18 +17,32 @@ Public Class frmRelationship
     Private Entity As EntityMetadata
     Public Relationship As RelationshipMetadata
     Public RelationshipType As RelationshipType
+
+    Private Class RelationshipItem
+        Public ReadOnly Name As String
+        Public ReadOnly IsFrom As Boolean
+
+        Public Sub New(ByVal Name As String, ByVal IsFrom As Boolean)
+            Me.Name = Name
+            Me.IsFrom = IsFrom
+        End Sub
+
+        Public Overrides Function ToString() As String
+            Return Name
+        End Function
+    End Class
 #End Region
 
 #Region " OnLoad "
     ''' <summary>
-    ''' Both directions go into one sorted list by name only, so the direction is recovered on OK.
+    ''' Both directions go into one sorted list shown by name, and each entry keeps its direction.
     ''' </summary>
     Private Sub frmRelationship_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For Each Relationship As RelationshipMetadata In Entity.ReferencesTo
-            Me.lstRelationship.Items.Add(Relationship.Name)
+            Me.lstRelationship.Items.Add(New RelationshipItem(Relationship.Name, False))
         Next
         For Each Relationship As RelationshipMetadata In Entity.ReferencesFrom
-            Me.lstRelationship.Items.Add(Relationship.Name)
+            Me.lstRelationship.Items.Add(New RelationshipItem(Relationship.Name, True))
         Next
     End Sub
 #End Region
@@ -45,12 +59,13 @@ Public Class frmRelationship
             Exit Sub
         End If
 
-        Dim RelationshipName As String = lstRelationship.SelectedItem.ToString()
+        Dim Selected As RelationshipItem = DirectCast(lstRelationship.SelectedItem, RelationshipItem)
+        Dim RelationshipName As String = Selected.Name
 
-        ' ReferencesTo is searched first, so a name present in both collections resolves as a To
-        ' relationship.
+        ' Only the collection matching the direction of the selected entry is used, so a name
+        ' present in both collections resolves to the chosen direction.
         For Each Relationship As RelationshipMetadata In Entity.ReferencesTo
-            If Relationship.Name = RelationshipName Then
+            If Not Selected.IsFrom AndAlso Relationship.Name = RelationshipName Then
                 Me.Relationship = Relationship
                 RelationshipType = Obnolin.FetchXMLBuilder.RelationshipType.ToRelationship
                 DialogResult = Windows.Forms.DialogResult.OK
@@ -59,7 +74,7 @@ Public Class frmRelationship
             End If
         Next
         For Each Relationship As RelationshipMetadata In Entity.ReferencesFrom
-            If Relationship.Name = RelationshipName Then
+            If Selected.IsFrom AndAlso Relationship.Name = RelationshipName Then
                 Me.Relationship = Relationship
                 RelationshipType = Obnolin.FetchXMLBuilder.RelationshipType.FromRelationship
                 DialogResult = Windows.Forms.DialogResult.OK
