@@ -76,16 +76,16 @@ Public Class frmLinkedEntity
                 lstType.SelectedItem = lstType.Items(lstType.FindString(LinkedEntity.LinkType))
             If LinkedEntity.LinkFrom IsNot Nothing AndAlso _
                 LinkedEntity.LinkFrom.Length > 0 Then _
-                lstFrom.SelectedItem = lstFrom.Items(lstFrom.FindString(LinkedEntity.LinkFrom))
+                lstFrom.SelectedIndex = lstFrom.FindString(LinkedEntity.LinkFrom)
             If LinkedEntity.LinkTo IsNot Nothing AndAlso _
                 LinkedEntity.LinkTo.Length > 0 Then _
-                lstTo.SelectedItem = lstTo.Items(lstTo.FindString(LinkedEntity.LinkTo))
+                lstTo.SelectedIndex = lstTo.FindString(LinkedEntity.LinkTo)
             If LinkedEntity.LinkAlias IsNot Nothing Then txtAlias.Text = LinkedEntity.LinkAlias
             chkAllAttributes.Checked = LinkedEntity.AllAttributes
             ' When all attributes are returned, the saved attribute list is not shown as checks.
             If Not LinkedEntity.AllAttributes Then
                 For Each Attribute As String In LinkedEntity.Attributes
-                    lstAttributes.SetItemChecked(lstAttributes.FindString(Attribute), True)
+                    If lstAttributes.FindString(Attribute) >= 0 Then lstAttributes.SetItemChecked(lstAttributes.FindString(Attribute), True)
                 Next
             End If
         End If
