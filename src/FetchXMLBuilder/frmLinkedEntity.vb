@@ -203,6 +203,7 @@ Public Class frmLinkedEntity
         If frmFilter.ShowDialog() = Windows.Forms.DialogResult.OK Then
             LinkedEntity.Filters.Add(Filter)
         End If
+        frmFilter.Dispose()
         ' The list is reloaded on both outcomes. The filter joins the link only on OK.
         LoadFilters()
     End Sub
@@ -217,6 +218,7 @@ Public Class frmLinkedEntity
         Dim Filter As FetchXML.Filter = lstFilters.SelectedItem
         Dim frmFilter As New frmFilter(Filter, Helpers.GetEntity(LinkedEntity.Name))
         If frmFilter.ShowDialog() = Windows.Forms.DialogResult.OK Then LoadFilters()
+        frmFilter.Dispose()
     End Sub
 
     Private Sub btnDeleteFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteFilter.Click

@@ -147,6 +147,7 @@ Public Class frmMain
                 ' frmFiltr itself.
                 Fetch.Entity.Filters.Add(fltr)
         End Select
+        frmFiltr.Dispose()
         ' Runs on cancel too, which still clears txtQuery and txtResult.
         LoadFilters()
     End Sub
@@ -161,6 +162,7 @@ Public Class frmMain
         If frmFiltr.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             LoadFilters()
         End If
+        frmFiltr.Dispose()
     End Sub
 
     Private Sub btnDeleteFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteFilter.Click

@@ -130,6 +130,7 @@ Public Class frmMain
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Fetch.Entity.Filters.Add(filter)
         End If
+        frm.Dispose()
         LoadFilters()
     End Sub
 
@@ -145,6 +146,7 @@ Public Class frmMain
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             LoadFilters()
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub btnDeleteFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteFilter.Click
