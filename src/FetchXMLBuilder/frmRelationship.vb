@@ -42,11 +42,12 @@ Public Class frmRelationship
 
         Dim RelName As String = lstRelationship.SelectedItem.ToString()
 
-        ' ReferencesTo is searched first, so a name found in both collections resolves as
-        ' ToRelationship.
+        ' A self-referencing relationship is listed twice under one name: the first entry stands
+        ' for ReferencesTo, the second for ReferencesFrom.
+        Dim IsFrom As Boolean = lstRelationship.FindStringExact(RelName) < lstRelationship.SelectedIndex
         Dim rel As MetaDataServiceSDK.RelationshipMetadata
         For Each rel In Entity.ReferencesTo
-            If rel.Name = RelName Then
+            If rel.Name = RelName And Not IsFrom Then
                 Me.Relationship = rel
                 Me.RelationshipType = FetchXMLBuilder.RelationshipType.ToRelationship
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
