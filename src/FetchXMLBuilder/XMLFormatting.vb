@@ -1,10 +1,10 @@
 Namespace FetchXMLBuilder
 Public Class XMLFormatting
     ''' <summary>
-    ''' Only apostrophes change, so O'Brien becomes O&amp;#x27;Brien; Nothing throws.
+    ''' Ampersands, less-than signs and apostrophes are escaped, so O'Brien becomes O&amp;#x27;Brien; Nothing throws.
     ''' </summary>
     Public Shared Function Format(ByVal Input As String) As String
-        Return Input.Replace("'", "&#x27;")
+        Return Input.Replace("&", "&amp;").Replace("<", "&lt;").Replace("'", "&#x27;")
     End Function
 End Class
 End Namespace
