@@ -135,9 +135,56 @@ Public Class QueryTests
     End Sub
 
     <Test>
+    Public Sub ValuesWithQuotesAmpersandsAndLessThanSignsStayWellFormed()
+        Dim Main As frmMain = Start()
+        Pick(Main, "account")
+        Expect(Of frmFilter)(Sub(F)
+                                 F.btnAdd.PerformClick()
+                                 F.btnAdd.PerformClick()
+                                 F.btnOK.PerformClick()
+                             End Sub)
+        AddCondition("name", "eq", "O'Neil & Sons")
+        AddCondition("name", "in", "A < B" & vbCrLf & "C & D")
+        Main.btnAddFilter.PerformClick()
+        Verify()
+        Dim Query As New Xml.XmlDocument
+        Query.LoadXml(CreateXml(Main))
+        Assert.That(Query.SelectSingleNode("//condition[@operator='eq']/@value").Value, [Is].EqualTo("O'Neil & Sons"))
+        Assert.That(Query.SelectNodes("//value").Cast(Of Xml.XmlNode).Select(Function(N) N.InnerText), [Is].EqualTo({"A < B", "C & D"}))
+    End Sub
+
+    <Test>
+    Public Sub ConditionAndLinkDialogsOpenOnAttributesMissingFromTheMetadata()
+        Dim Main As frmMain = Start()
+        Clipboard.SetText("<fetch mapping='logical'><entity name='account'><filter type='and'><condition attribute='gone' operator='eq' value='1'/></filter>" & _
+            "<link-entity name='contact' from='gonefrom' to='goneto' alias='c'><attribute name='gone'/></link-entity></entity></fetch>")
+        Main.PasteToolStripMenuItem.PerformClick()
+        Main.lstFilters.SelectedIndex = 0
+        Expect(Of frmFilter)(Sub(F)
+                                 F.lstConditions.SelectedIndex = 0
+                                 F.btnEdit.PerformClick()
+                                 F.btnCancel.PerformClick()
+                             End Sub)
+        Expect(Of frmCondition)(Sub(C)
+                                    Assert.That(C.lstAttributes.SelectedIndex, [Is].EqualTo(-1))
+                                    C.btnCancel.PerformClick()
+                                End Sub)
+        Main.btnEditFilter.PerformClick()
+        Main.lstLinks.SelectedIndex = 0
+        Expect(Of frmLinkedEntity)(Sub(F)
+                                       Assert.That(F.lstFrom.SelectedIndex, [Is].EqualTo(-1))
+                                       F.btnOK.PerformClick()
+                                   End Sub)
+        Main.btnEditLinkElement.PerformClick()
+        Verify()
+        Assert.That(CreateXml(Main), Does.Contain("<link-entity name='contact' from='gonefrom' to='goneto' alias='c'"))
+    End Sub
+
+    <Test>
     Public Sub EditOrderAddsMovesAndSortsAndCancelKeepsTheOldOrder()
         Dim Main As frmMain = Start()
         Pick(Main, "account")
+        CreateXml(Main)
         Expect(Of frmOrder)(Sub(F)
                                 Choose(F.lstAttributes, "name")
                                 Choose(F.lstAttributes, "createdon")
@@ -150,6 +197,7 @@ Public Class QueryTests
         Main.btnEditOrder.PerformClick()
         Verify()
         Assert.That(Items(Main.lstOrder), [Is].EqualTo({"name descending", "createdon ascending"}))
+        Assert.That(Text(Main.txtQuery), [Is].Empty)
         Expect(Of frmOrder)(Sub(F)
                                 F.lstOrder.SelectedIndex = 0
                                 F.btnRemove.PerformClick()

@@ -28,6 +28,7 @@ Friend Module Ui
         If Clock Is Nothing Then
             Clock = New Timer With {.Interval = 50}
             AddHandler Clock.Tick, AddressOf Tick
+            AddHandler Application.ThreadException, Sub(S, E) Failures.Add(E.Exception)
             Clock.Start()
         End If
         Pending.Enqueue(New KeyValuePair(Of String, Action(Of Form))(TypeName, Action))
@@ -81,7 +82,8 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Fails when a queued dialog never showed or its answer threw; clears the queue.
+    ''' Fails when a queued dialog never showed, or its answer or the program's event handler threw;
+    ''' clears the queue.
     ''' </summary>
     Friend Sub Verify()
         Application.DoEvents()
