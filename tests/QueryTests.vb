@@ -191,7 +191,7 @@ Public Class QueryTests
                                 F.btnAdd.PerformClick()
                                 F.lstOrder.SelectedIndex = 1
                                 F.btnUp.PerformClick()
-                                F.frmDescending.PerformClick()
+                                F.btnDescending.PerformClick()
                                 F.btnOK.PerformClick()
                             End Sub)
         Main.btnEditOrder.PerformClick()

@@ -27,7 +27,7 @@ Partial Class frmOrder
         Me.btnOK = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.btnAscending = New System.Windows.Forms.Button()
-        Me.frmDescending = New System.Windows.Forms.Button()
+        Me.btnDescending = New System.Windows.Forms.Button()
         Me.lstAttributes = New System.Windows.Forms.ListBox()
         Me.lstOrder = New System.Windows.Forms.ListBox()
         Me.SuspendLayout()
@@ -90,15 +90,15 @@ Partial Class frmOrder
         Me.btnAscending.Text = "Ascending"
         Me.btnAscending.UseVisualStyleBackColor = True
         '
-        'frmDescending
+        'btnDescending
         '
-        Me.frmDescending.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.frmDescending.Location = New System.Drawing.Point(535, 102)
-        Me.frmDescending.Name = "frmDescending"
-        Me.frmDescending.Size = New System.Drawing.Size(75, 23)
-        Me.frmDescending.TabIndex = 9
-        Me.frmDescending.Text = "Descending"
-        Me.frmDescending.UseVisualStyleBackColor = True
+        Me.btnDescending.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnDescending.Location = New System.Drawing.Point(535, 102)
+        Me.btnDescending.Name = "btnDescending"
+        Me.btnDescending.Size = New System.Drawing.Size(75, 23)
+        Me.btnDescending.TabIndex = 9
+        Me.btnDescending.Text = "Descending"
+        Me.btnDescending.UseVisualStyleBackColor = True
         '
         'lstAttributes
         '
@@ -131,7 +131,7 @@ Partial Class frmOrder
         Me.ClientSize = New System.Drawing.Size(626, 232)
         Me.Controls.Add(Me.lstOrder)
         Me.Controls.Add(Me.lstAttributes)
-        Me.Controls.Add(Me.frmDescending)
+        Me.Controls.Add(Me.btnDescending)
         Me.Controls.Add(Me.btnAscending)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOK)
@@ -151,7 +151,7 @@ Partial Class frmOrder
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnAscending As System.Windows.Forms.Button
-    Friend WithEvents frmDescending As System.Windows.Forms.Button
+    Friend WithEvents btnDescending As System.Windows.Forms.Button
     Friend WithEvents lstAttributes As System.Windows.Forms.ListBox
     Friend WithEvents lstOrder As System.Windows.Forms.ListBox
 End Class

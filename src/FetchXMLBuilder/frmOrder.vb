@@ -85,7 +85,7 @@ Public Class frmOrder
         Call LoadOrder()
     End Sub
 
-    Private Sub frmDescending_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frmDescending.Click
+    Private Sub btnDescending_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDescending.Click
         'sets the sort order to descending
 
         If lstOrder.SelectedIndex <> -1 Then

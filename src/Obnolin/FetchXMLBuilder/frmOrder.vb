@@ -91,7 +91,7 @@ Public Class frmOrder
         LoadOrder()
     End Sub
 
-    Private Sub frmDescending_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles frmDescending.Click
+    Private Sub btnDescending_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDescending.Click
         If lstOrder.SelectedIndex <> -1 Then
             CType(Me.lstOrder.SelectedItem, Order).Descending = True
         End If
