@@ -344,10 +344,9 @@ Public Class frmMain
             Fetch.Entity.NoAttributes = chkNoAttrib.Checked
             Fetch.Aggregate = chkAggregate.Checked
             oXMLDoc = New XmlDocument
-            Dim query As String = Fetch.ToXML
             ' Reparsing the generated string checks that it is well-formed and gives FormatXML a
             ' node tree; a parse error ends in the message box below.
-            oXMLDoc.LoadXml(query)
+            oXMLDoc.LoadXml(Fetch.ToXML)
             txtQuery.Text = FormatXML(oXMLDoc, 0)
             tabsMain.SelectTab(tabQuery)
             Cursor = Cursors.Default
@@ -376,8 +375,7 @@ Public Class frmMain
             oXMLDoc.XmlResolver = Nothing
             ' The text in txtQuery is sent, not Fetch.ToXML, so hand edits made in the query box
             ' are what runs.
-            Dim query As String = CrmService.Fetch(txtQuery.Text)
-            oXMLDoc.LoadXml(query)
+            oXMLDoc.LoadXml(CrmService.Fetch(txtQuery.Text))
 
             txtResult.Text = FormatXML(oXMLDoc.DocumentElement)
             tabsMain.SelectTab(tabResults)
