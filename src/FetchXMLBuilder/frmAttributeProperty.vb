@@ -26,10 +26,9 @@ Public Class frmAttributeProperty
         ' On a modal dialog this closes the form once the handler returns.
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Att.AttributeAlias = txtAlias.Text
-        ' No selection is stored as an empty string, meaning no aggregate, unless the aggregate is not in the list; that one is kept.
-        If lstAggregate.SelectedIndex = -1 Then
-            If lstAggregate.FindStringExact(Att.Aggregate) <> -1 Then Att.Aggregate = ""
-        Else
+        ' The list can't be cleared, so no selection means the aggregate is empty or not in the
+        ' list; either is kept as it was.
+        If lstAggregate.SelectedIndex <> -1 Then
             Att.Aggregate = lstAggregate.SelectedItem.ToString
         End If
     End Sub

@@ -32,7 +32,7 @@ Public Class frmCondition
         LoadAttributes()
 
         ' Set Form with Condition variables
-        If Me.Condition.Attribute IsNot Nothing AndAlso Me.Condition.Attribute.Length > 0 AndAlso Me.lstAttributes.FindString(Me.Condition.Attribute) >= 0 Then Me.lstAttributes.SelectedItem = Me.lstAttributes.Items(Me.lstAttributes.FindString(Me.Condition.Attribute))
+        If Me.Condition.Attribute IsNot Nothing AndAlso Me.Condition.Attribute.Length > 0 Then Me.lstAttributes.SelectedIndex = Me.lstAttributes.FindString(Me.Condition.Attribute)
         ' FindString matches by case-insensitive prefix and takes the first hit in list order, so
         ' "eq" must stay listed before "eq-userid".
         Me.lstOperator.SelectedItem = Me.lstOperator.Items(Me.lstOperator.FindString(Me.Condition.ConditionOperator))
