@@ -136,6 +136,7 @@ Public Class frmLinkedEntity
     End Sub
 
     Private Sub lstEntity_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstEntity.SelectedIndexChanged
+        If lstEntity.SelectedIndex = -1 Then Return
         ' Undoing the selection raises this event again. The name then matches, so there is no
         ' second prompt and no reset.
         If LinkedEntity IsNot Nothing AndAlso _
@@ -162,6 +163,10 @@ Public Class frmLinkedEntity
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If lstEntity.SelectedIndex = -1 Then
+            MessageBox.Show("Select an entity.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
+        End If
         ' Link fields are only overwritten when something is selected, so values carried over from
         ' the copy survive otherwise.
         If lstTo.SelectedIndex > -1 Then LinkedEntity.LinkTo = lstTo.SelectedItem.ToString
@@ -243,9 +248,10 @@ Public Class frmLinkedEntity
             Return
         Dim frmRelationship As frmRelationship = New frmRelationship(Entity)
         If frmRelationship.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Clearing the link makes the entity selection below build a fresh link without asking
-            ' again.
+            ' Clearing the link and the selection makes the entity selection below build a fresh
+            ' link without asking again, even when it selects the entity already chosen.
             LinkedEntity = Nothing
+            lstEntity.SelectedIndex = -1
             ' In the FromRelationship case the linked entity is the referenced side: To takes the
             ' referencing attribute and From the referenced one. In the other case the linked
             ' entity is the referencing side, and the attributes swap.
